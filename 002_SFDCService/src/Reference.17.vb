@@ -446,6 +446,36 @@ Public Class StreamingEnabledHeader
 End Class
 
 ''' <summary>
+''' Deriving from SoapHeader lets a proxy place this object in the SOAP header. The anonymous
+''' type with its own root makes it a PackageVersionHeader element in the enterprise namespace.
+''' </summary>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("wsdl", "2.0.50727.3038"),  _
+ System.SerializableAttribute(),  _
+ System.Diagnostics.DebuggerStepThroughAttribute(),  _
+ System.ComponentModel.DesignerCategoryAttribute("code"),  _
+ System.Xml.Serialization.XmlTypeAttribute(AnonymousType:=true, [Namespace]:="urn:enterprise.soap.sforce.com"),  _
+ System.Xml.Serialization.XmlRootAttribute([Namespace]:="urn:enterprise.soap.sforce.com", IsNullable:=false)>  _
+Public Class PackageVersionHeader
+    Inherits System.Web.Services.Protocols.SoapHeader
+    
+    Private packageVersionsField() As PackageVersion
+    
+    ''' <summary>
+    ''' XmlElement without a wrapper writes each item as its own sibling packageVersions
+    ''' element. Nothing and an empty array both produce no elements.
+    ''' </summary>
+    <System.Xml.Serialization.XmlElementAttribute("packageVersions")>  _
+    Public Property packageVersions() As PackageVersion()
+        Get
+            Return Me.packageVersionsField
+        End Get
+        Set
+            Me.packageVersionsField = value
+        End Set
+    End Property
+End Class
+
+''' <summary>
 ''' Carries the outcome of an asynchronous login to its completed handler. The constructor is
 ''' Friend, so only code in this assembly creates it.
 ''' </summary>
@@ -482,6 +512,16 @@ Public Class loginCompletedEventArgs
 End Class
 
 ''' <summary>
+''' logout uses the base AsyncCompletedEventArgs, which carries only Error, Cancelled and
+''' UserState. Check Error before treating the call as successful.
+''' </summary>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("wsdl", "2.0.50727.3038")>  _
+Public Delegate Sub logoutCompletedEventHandler(ByVal sender As Object, ByVal e As System.ComponentModel.AsyncCompletedEventArgs)
+
+<System.CodeDom.Compiler.GeneratedCodeAttribute("wsdl", "2.0.50727.3038")>  _
+Public Delegate Sub loginCompletedEventHandler(ByVal sender As Object, ByVal e As loginCompletedEventArgs)
+
+''' <summary>
 ''' Same pattern as loginCompletedEventArgs, for a single DescribeSObjectResult.
 ''' </summary>
 <System.CodeDom.Compiler.GeneratedCodeAttribute("wsdl", "2.0.50727.3038"),  _
@@ -504,6 +544,9 @@ Public Class describeSObjectCompletedEventArgs
         End Get
     End Property
 End Class
+
+<System.CodeDom.Compiler.GeneratedCodeAttribute("wsdl", "2.0.50727.3038")>  _
+Public Delegate Sub describeSObjectCompletedEventHandler(ByVal sender As Object, ByVal e As describeSObjectCompletedEventArgs)
 
 ''' <summary>
 ''' Result is an array cast as a whole. Its length is whatever the call returned, and it may be
@@ -534,6 +577,9 @@ Public Class describeSObjectsCompletedEventArgs
     End Property
 End Class
 
+<System.CodeDom.Compiler.GeneratedCodeAttribute("wsdl", "2.0.50727.3038")>  _
+Public Delegate Sub describeSObjectsCompletedEventHandler(ByVal sender As Object, ByVal e As describeSObjectsCompletedEventArgs)
+
 ''' <summary>
 ''' Single-object result: Nothing at index 0 passes through the cast as Nothing.
 ''' </summary>
@@ -557,6 +603,9 @@ Public Class describeGlobalCompletedEventArgs
         End Get
     End Property
 End Class
+
+<System.CodeDom.Compiler.GeneratedCodeAttribute("wsdl", "2.0.50727.3038")>  _
+Public Delegate Sub describeGlobalCompletedEventHandler(ByVal sender As Object, ByVal e As describeGlobalCompletedEventArgs)
 
 ''' <summary>
 ''' Array result, read through the same guard-then-cast sequence as the other completed args.
@@ -582,6 +631,9 @@ Public Class describeDataCategoryGroupsCompletedEventArgs
     End Property
 End Class
 
+<System.CodeDom.Compiler.GeneratedCodeAttribute("wsdl", "2.0.50727.3038")>  _
+Public Delegate Sub describeDataCategoryGroupsCompletedEventHandler(ByVal sender As Object, ByVal e As describeDataCategoryGroupsCompletedEventArgs)
+
 ''' <summary>
 ''' Array result, cast whole from index 0.
 ''' </summary>
@@ -605,6 +657,9 @@ Public Class describeDataCategoryGroupStructuresCompletedEventArgs
         End Get
     End Property
 End Class
+
+<System.CodeDom.Compiler.GeneratedCodeAttribute("wsdl", "2.0.50727.3038")>  _
+Public Delegate Sub describeDataCategoryGroupStructuresCompletedEventHandler(ByVal sender As Object, ByVal e As describeDataCategoryGroupStructuresCompletedEventArgs)
 
 ''' <summary>
 ''' Array result; an empty array and Nothing are distinct outcomes for the caller.
@@ -630,6 +685,9 @@ Public Class describeFlexiPagesCompletedEventArgs
     End Property
 End Class
 
+<System.CodeDom.Compiler.GeneratedCodeAttribute("wsdl", "2.0.50727.3038")>  _
+Public Delegate Sub describeFlexiPagesCompletedEventHandler(ByVal sender As Object, ByVal e As describeFlexiPagesCompletedEventArgs)
+
 ''' <summary>
 ''' Array of menu items cast from index 0, after the error and cancel check.
 ''' </summary>
@@ -653,6 +711,9 @@ Public Class describeAppMenuCompletedEventArgs
         End Get
     End Property
 End Class
+
+<System.CodeDom.Compiler.GeneratedCodeAttribute("wsdl", "2.0.50727.3038")>  _
+Public Delegate Sub describeAppMenuCompletedEventHandler(ByVal sender As Object, ByVal e As describeAppMenuCompletedEventArgs)
 
 ''' <summary>
 ''' Single result object, not an array, unlike describeThemeCompletedEventArgs.
@@ -678,6 +739,9 @@ Public Class describeGlobalThemeCompletedEventArgs
     End Property
 End Class
 
+<System.CodeDom.Compiler.GeneratedCodeAttribute("wsdl", "2.0.50727.3038")>  _
+Public Delegate Sub describeGlobalThemeCompletedEventHandler(ByVal sender As Object, ByVal e As describeGlobalThemeCompletedEventArgs)
+
 ''' <summary>
 ''' Array result, even though the related global theme call returns a single object.
 ''' </summary>
@@ -701,6 +765,9 @@ Public Class describeThemeCompletedEventArgs
         End Get
     End Property
 End Class
+
+<System.CodeDom.Compiler.GeneratedCodeAttribute("wsdl", "2.0.50727.3038")>  _
+Public Delegate Sub describeThemeCompletedEventHandler(ByVal sender As Object, ByVal e As describeThemeCompletedEventArgs)
 
 ''' <summary>
 ''' Single result object cast from index 0.
@@ -726,6 +793,9 @@ Public Class describeLayoutCompletedEventArgs
     End Property
 End Class
 
+<System.CodeDom.Compiler.GeneratedCodeAttribute("wsdl", "2.0.50727.3038")>  _
+Public Delegate Sub describeLayoutCompletedEventHandler(ByVal sender As Object, ByVal e As describeLayoutCompletedEventArgs)
+
 ''' <summary>
 ''' Single result object, read only after the error and cancel check.
 ''' </summary>
@@ -749,6 +819,9 @@ Public Class describeSoftphoneLayoutCompletedEventArgs
         End Get
     End Property
 End Class
+
+<System.CodeDom.Compiler.GeneratedCodeAttribute("wsdl", "2.0.50727.3038")>  _
+Public Delegate Sub describeSoftphoneLayoutCompletedEventHandler(ByVal sender As Object, ByVal e As describeSoftphoneLayoutCompletedEventArgs)
 
 ''' <summary>
 ''' Array result, one element per returned layout.
@@ -774,6 +847,9 @@ Public Class describeSearchLayoutsCompletedEventArgs
     End Property
 End Class
 
+<System.CodeDom.Compiler.GeneratedCodeAttribute("wsdl", "2.0.50727.3038")>  _
+Public Delegate Sub describeSearchLayoutsCompletedEventHandler(ByVal sender As Object, ByVal e As describeSearchLayoutsCompletedEventArgs)
+
 ''' <summary>
 ''' Array result, cast whole.
 ''' </summary>
@@ -797,6 +873,9 @@ Public Class describeSearchScopeOrderCompletedEventArgs
         End Get
     End Property
 End Class
+
+<System.CodeDom.Compiler.GeneratedCodeAttribute("wsdl", "2.0.50727.3038")>  _
+Public Delegate Sub describeSearchScopeOrderCompletedEventHandler(ByVal sender As Object, ByVal e As describeSearchScopeOrderCompletedEventArgs)
 
 ''' <summary>
 ''' Single result object, despite the plural class name.
@@ -822,6 +901,9 @@ Public Class describeCompactLayoutsCompletedEventArgs
     End Property
 End Class
 
+<System.CodeDom.Compiler.GeneratedCodeAttribute("wsdl", "2.0.50727.3038")>  _
+Public Delegate Sub describeCompactLayoutsCompletedEventHandler(ByVal sender As Object, ByVal e As describeCompactLayoutsCompletedEventArgs)
+
 ''' <summary>
 ''' Array result of DescribeApprovalLayout.
 ''' </summary>
@@ -846,6 +928,9 @@ Public Class describeApprovalLayoutCompletedEventArgs
     End Property
 End Class
 
+<System.CodeDom.Compiler.GeneratedCodeAttribute("wsdl", "2.0.50727.3038")>  _
+Public Delegate Sub describeApprovalLayoutCompletedEventHandler(ByVal sender As Object, ByVal e As describeApprovalLayoutCompletedEventArgs)
+
 ''' <summary>
 ''' Array result of DescribeTabSetResult.
 ''' </summary>
@@ -869,6 +954,9 @@ Public Class describeTabsCompletedEventArgs
         End Get
     End Property
 End Class
+
+<System.CodeDom.Compiler.GeneratedCodeAttribute("wsdl", "2.0.50727.3038")>  _
+Public Delegate Sub describeTabsCompletedEventHandler(ByVal sender As Object, ByVal e As describeTabsCompletedEventArgs)
 
 ''' <summary>
 ''' Same shape as updateCompletedEventArgs, both returning SaveResult(); only the class name
@@ -895,6 +983,9 @@ Public Class createCompletedEventArgs
     End Property
 End Class
 
+<System.CodeDom.Compiler.GeneratedCodeAttribute("wsdl", "2.0.50727.3038")>  _
+Public Delegate Sub createCompletedEventHandler(ByVal sender As Object, ByVal e As createCompletedEventArgs)
+
 ''' <summary>
 ''' Shares SaveResult() with create. The array is taken as returned, with no reordering here.
 ''' </summary>
@@ -918,6 +1009,9 @@ Public Class updateCompletedEventArgs
         End Get
     End Property
 End Class
+
+<System.CodeDom.Compiler.GeneratedCodeAttribute("wsdl", "2.0.50727.3038")>  _
+Public Delegate Sub updateCompletedEventHandler(ByVal sender As Object, ByVal e As updateCompletedEventArgs)
 
 ''' <summary>
 ''' Returns UpsertResult(), a type separate from SaveResult(), so create or update handling code
@@ -944,6 +1038,9 @@ Public Class upsertCompletedEventArgs
     End Property
 End Class
 
+<System.CodeDom.Compiler.GeneratedCodeAttribute("wsdl", "2.0.50727.3038")>  _
+Public Delegate Sub upsertCompletedEventHandler(ByVal sender As Object, ByVal e As upsertCompletedEventArgs)
+
 ''' <summary>
 ''' Array result of MergeResult.
 ''' </summary>
@@ -967,6 +1064,9 @@ Public Class mergeCompletedEventArgs
         End Get
     End Property
 End Class
+
+<System.CodeDom.Compiler.GeneratedCodeAttribute("wsdl", "2.0.50727.3038")>  _
+Public Delegate Sub mergeCompletedEventHandler(ByVal sender As Object, ByVal e As mergeCompletedEventArgs)
 
 ''' <summary>
 ''' Array result of DeleteResult. Per-item outcomes are in the elements; Result throws only when
@@ -993,6 +1093,9 @@ Public Class deleteCompletedEventArgs
     End Property
 End Class
 
+<System.CodeDom.Compiler.GeneratedCodeAttribute("wsdl", "2.0.50727.3038")>  _
+Public Delegate Sub deleteCompletedEventHandler(ByVal sender As Object, ByVal e As deleteCompletedEventArgs)
+
 ''' <summary>
 ''' Array result of UndeleteResult, following the same per-item versus whole-call split as
 ''' delete.
@@ -1018,6 +1121,9 @@ Public Class undeleteCompletedEventArgs
     End Property
 End Class
 
+<System.CodeDom.Compiler.GeneratedCodeAttribute("wsdl", "2.0.50727.3038")>  _
+Public Delegate Sub undeleteCompletedEventHandler(ByVal sender As Object, ByVal e As undeleteCompletedEventArgs)
+
 ''' <summary>
 ''' Array result of EmptyRecycleBinResult.
 ''' </summary>
@@ -1041,6 +1147,9 @@ Public Class emptyRecycleBinCompletedEventArgs
         End Get
     End Property
 End Class
+
+<System.CodeDom.Compiler.GeneratedCodeAttribute("wsdl", "2.0.50727.3038")>  _
+Public Delegate Sub emptyRecycleBinCompletedEventHandler(ByVal sender As Object, ByVal e As emptyRecycleBinCompletedEventArgs)
 
 ''' <summary>
 ''' Array of sObject. Array covariance lets the cast succeed when the stored array's element
@@ -1069,6 +1178,9 @@ Public Class retrieveCompletedEventArgs
     End Property
 End Class
 
+<System.CodeDom.Compiler.GeneratedCodeAttribute("wsdl", "2.0.50727.3038")>  _
+Public Delegate Sub retrieveCompletedEventHandler(ByVal sender As Object, ByVal e As retrieveCompletedEventArgs)
+
 ''' <summary>
 ''' Array result of ProcessResult, read through the same guard and cast as the rest.
 ''' </summary>
@@ -1093,3 +1205,6 @@ Public Class processCompletedEventArgs
         End Get
     End Property
 End Class
+
+<System.CodeDom.Compiler.GeneratedCodeAttribute("wsdl", "2.0.50727.3038")>  _
+Public Delegate Sub processCompletedEventHandler(ByVal sender As Object, ByVal e As processCompletedEventArgs)

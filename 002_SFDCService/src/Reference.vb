@@ -5,36 +5,6 @@ Imports System.Xml.Serialization
 
 
 ''' <summary>
-''' Deriving from SoapHeader lets a proxy place this object in the SOAP header. The anonymous
-''' type with its own root makes it a PackageVersionHeader element in the enterprise namespace.
-''' </summary>
-<System.CodeDom.Compiler.GeneratedCodeAttribute("wsdl", "2.0.50727.3038"),  _
- System.SerializableAttribute(),  _
- System.Diagnostics.DebuggerStepThroughAttribute(),  _
- System.ComponentModel.DesignerCategoryAttribute("code"),  _
- System.Xml.Serialization.XmlTypeAttribute(AnonymousType:=true, [Namespace]:="urn:enterprise.soap.sforce.com"),  _
- System.Xml.Serialization.XmlRootAttribute([Namespace]:="urn:enterprise.soap.sforce.com", IsNullable:=false)>  _
-Public Class PackageVersionHeader
-    Inherits System.Web.Services.Protocols.SoapHeader
-    
-    Private packageVersionsField() As PackageVersion
-    
-    ''' <summary>
-    ''' XmlElement without a wrapper writes each item as its own sibling packageVersions
-    ''' element. Nothing and an empty array both produce no elements.
-    ''' </summary>
-    <System.Xml.Serialization.XmlElementAttribute("packageVersions")>  _
-    Public Property packageVersions() As PackageVersion()
-        Get
-            Return Me.packageVersionsField
-        End Get
-        Set
-            Me.packageVersionsField = value
-        End Set
-    End Property
-End Class
-
-''' <summary>
 ''' majorNumber and minorNumber are plain Integers with no Specified flag, so both are always
 ''' sent. An entry left unset goes out as 0 and 0.
 ''' </summary>
