@@ -154,11 +154,11 @@ Partial Public Class StandInServer
     End Function
 
     Private Function DescribeAppMenu() As Object
-        Return TypeNames().Select(Function(t) Obj("result",
+        Return Obj("result", TypeNames().Select(Function(t) Obj("appMenuItems",
                    Obj("label", Label(t) & "s"),
                    Obj("name", t),
                    Obj("type", "Tab"),
-                   Obj("url", Endpoint & KeyPrefix(t) & "/o"))).ToList()
+                   Obj("url", Endpoint & KeyPrefix(t) & "/o"))))
     End Function
 
     Private Function DescribeGlobalTheme() As XElement
@@ -170,7 +170,7 @@ Partial Public Class StandInServer
     Private Function DescribeTheme(op As XElement) As Object
         Dim names = Args(op, "sobjectType")
         If names.Count = 0 Then names = TypeNames()
-        Return names.Select(Function(t) Obj("result", Obj("name", t))).ToList()
+        Return Obj("result", names.Select(Function(t) Obj("themeItems", Obj("name", t))))
     End Function
 
     Private Function DescribeLayout(op As XElement) As XElement
@@ -238,10 +238,10 @@ Partial Public Class StandInServer
 
     Private Function DescribeApprovalLayout(op As XElement) As Object
         Dim t = KnownType(Arg(op, "sObjectType"))
-        Return Args(op, "approvalProcessNames").Select(Function(name) Obj("result",
+        Return Obj("result", Args(op, "approvalProcessNames").Select(Function(name) Obj("approvalLayouts",
                    Obj("label", Label(name)),
                    Editable(t).Select(Function(f, i) LayoutItem("layoutItems", f, False, i + 1)),
-                   Obj("name", name))).ToList()
+                   Obj("name", name))))
     End Function
 
     Private Function DescribeTabs() As XElement

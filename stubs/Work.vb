@@ -160,8 +160,8 @@ Partial Public Class StandInServer
         Return results
     End Function
 
-    ''' <summary>Sends stored email message records by id: an error for an unknown id or a
-    ''' record with no address.</summary>
+    ''' <summary>Sends the stored records named by id to their address (ToAddress, CcAddress,
+    ''' BccAddress or Email): an error for an unknown id or a record with no address.</summary>
     Private Function SendEmailMessage(op As XElement) As Object
         Dim results As New List(Of XElement)()
         For Each id In Args(op, "ids")
@@ -169,8 +169,8 @@ Partial Public Class StandInServer
             If record Is Nothing OrElse record.Deleted Then
                 results.Add(Obj("result", Obj("success", False), ErrorXml("errors", "INVALID_ID_FIELD", "No live record with id " & id)))
             Else
-                Dim recipients = {"ToAddress", "CcAddress", "BccAddress"}.Where(Function(f) Not String.IsNullOrWhiteSpace(record.Value(f))).Count()
-                results.Add(EmailResult(recipients, "The message " & record.Id & " has no ToAddress, CcAddress or BccAddress"))
+                Dim recipients = {"ToAddress", "CcAddress", "BccAddress", "Email"}.Where(Function(f) Not String.IsNullOrWhiteSpace(record.Value(f))).Count()
+                results.Add(EmailResult(recipients, "The message " & record.Id & " has no ToAddress, CcAddress, BccAddress or Email"))
             End If
         Next
         Return results
