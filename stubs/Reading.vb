@@ -94,8 +94,10 @@ Partial Public Class StandInServer
         If m.Groups("limit").Success Then rows = rows.Take(Integer.Parse(m.Groups("limit").Value)).ToList()
         Dim size = DefaultBatchSize
         Dim requested = HeaderValue(header, "QueryOptions", "batchSize")
-        Dim specified = HeaderValue(header, "QueryOptions", "batchSizeSpecified")
-        If requested IsNot Nothing AndAlso specified <> "false" AndAlso Integer.TryParse(requested, size) Then size = Math.Max(1, size)
+        ' Mono's WCF client writes batchSizeField and batchSizeFieldSpecified
+        Dim specified = If(HeaderValue(header, "QueryOptions", "batchSizeSpecified"), HeaderValue(header, "QueryOptions", "batchSizeFieldSpecified"))
+        Dim asked As Integer
+        If requested IsNot Nothing AndAlso specified <> "false" AndAlso Integer.TryParse(requested, asked) AndAlso asked > 0 Then size = asked
         Dim cursor As New QueryCursor With {.Rows = rows, .Fields = fields, .BatchSize = size}
         Return NextBatch(Nothing, cursor)
     End Function
