@@ -267,6 +267,7 @@ Public Class SforceServiceTests
     <Fact>
     Public Sub Job12_Compression()
         Dim z = LoginA(Of Watched)(fx)
+        z.Timeout = 10000
         z.SendCompressedRequest = True
         z.AcceptCompressedResponse = True
         z.create(Accounts(tag, 2))
