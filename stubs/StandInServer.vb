@@ -110,7 +110,7 @@ Partial Public Class StandInServer
                 data = packed.ToArray()
                 response.AddHeader("Content-Encoding", If(gzip, "gzip", "deflate"))
             End If
-            response.ContentLength64 = data.Length
+            response.SendChunked = True
             response.OutputStream.Write(data, 0, data.Length)
             response.OutputStream.Close()
         Catch ex As Exception

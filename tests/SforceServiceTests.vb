@@ -265,18 +265,20 @@ Public Class SforceServiceTests
 
     ''' <summary>Job 12: SforceServiceCompressed sends gzip bodies and takes gzip answers.</summary>
     <Fact>
-    Public Sub Job12_Compression()
+    Public Async Function Job12_Compression() As Threading.Tasks.Task
         Dim z = LoginA(Of Watched)(fx)
         z.Timeout = 10000
         z.SendCompressedRequest = True
         z.AcceptCompressedResponse = True
         z.create(Accounts(tag, 2))
-        Assert.Equal({tag & "-1", tag & "-2"}, Names(z.query("SELECT Name FROM Account WHERE Industry = '" & tag & "' ORDER BY Name").records))
+        Dim soql = "SELECT Name FROM Account WHERE Industry = '" & tag & "' ORDER BY Name"
+        Assert.Equal({tag & "-1", tag & "-2"}, Names(z.query(soql).records))
+        Assert.Equal({tag & "-1", tag & "-2"}, Names(CType(Await Raise(z, "query", {soql}), SFDCService.queryCompletedEventArgs).Result.records))
         z.SendCompressedRequest = False
         z.AcceptCompressedResponse = False
         Assert.Equal(2, z.query("SELECT Name FROM Account WHERE Industry = '" & tag & "'").size)
         Assert.Equal({"|", "gzip|gzip, deflate", "gzip|gzip, deflate", "|"}, z.Seen)
-    End Sub
+    End Function
 
     ''' <summary>Notes the Content-Encoding and Accept-Encoding each call was sent with (the
     ''' stand-in answers gzip to the latter; Mono drops the answer's header once it unzips).</summary>
