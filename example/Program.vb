@@ -17,7 +17,7 @@ Module Program
         Return New sObject() {New Account With {.Name = "Example One"}, New Account With {.Name = "Example Two"}}
     End Function
 
-    ' 001's WCF client, with a BasicHttpBinding and no config file.
+    ' SFDCServicesForce's WCF client, with a BasicHttpBinding and no config file.
     Private Sub RunWcf(url As String, username As String, password As String)
         Console.WriteLine("== WCF client (SoapClient)")
         Dim client As New SoapClient(New BasicHttpBinding(), New EndpointAddress(url))
@@ -42,7 +42,7 @@ Module Program
         Next
     End Sub
 
-    ' 002's ASMX client: Url from the command line, then the serverUrl that login returns.
+    ' SFDCService's ASMX client: Url from the command line, then the serverUrl that login returns.
     Private Sub RunAsmx(url As String, username As String, password As String)
         Console.WriteLine("== ASMX client (SforceService)")
         Dim service As New SFDCService.SforceService With {.Url = url}
