@@ -1,4 +1,5 @@
-''' <summary>Jobs 1 to 12 of PLAN.md through 002's ASMX client SforceService.</summary>
+''' <summary>SFDCService's ASMX client SforceService against the stand-in, with its event-based
+''' async pattern and SforceServiceCompressed.</summary>
 <Collection("StandIn")>
 Public Class SforceServiceTests
     Private ReadOnly fx As StandInFixture
@@ -17,7 +18,7 @@ Public Class SforceServiceTests
     End Function
 
     <Fact>
-    Public Sub Job1_SignInAndOut()
+    Public Sub SignInAndOut()
         Dim other As New SFDCService.SforceService With {.Url = fx.Endpoint}
         Dim logins = {1, 2}.Select(Function(i) other.login(fx.Username, fx.Password)).ToArray()
         Assert.Equal(fx.Endpoint, logins(0).serverUrl)
@@ -33,7 +34,7 @@ Public Class SforceServiceTests
     End Sub
 
     <Fact>
-    Public Sub Job2_ChangeRecords()
+    Public Sub ChangeRecords()
         Dim ids = Create(Enumerable.Range(1, 3).Select(Function(i) New Account With {.Name = tag & i, .Description = "d" & i, .Website = tag & i}).ToArray())
         Dim updated = a.update({New Account With {.Id = ids(0), .Name = tag & "A", .fieldsToNull = {"Description"}}, New Account With {.Id = ids(1), .Name = tag & "B"}})
         Assert.Equal(ids.Take(2), updated.Select(Function(r) r.id))
@@ -55,7 +56,7 @@ Public Class SforceServiceTests
     End Sub
 
     <Fact>
-    Public Sub Job3_ReadRecords()
+    Public Sub ReadRecords()
         Dim ids = Create(Accounts(tag, 3))
         Dim soql = "SELECT Id, Name FROM Account WHERE Industry = '" & tag & "' ORDER BY Name DESC"
         a.QueryOptionsValue = New SFDCService.QueryOptions With {.batchSize = 2, .batchSizeSpecified = True}
@@ -74,7 +75,7 @@ Public Class SforceServiceTests
     End Sub
 
     <Fact>
-    Public Sub Job4_Describe()
+    Public Sub Describe()
         Dim accountId = Create(Accounts(tag, 1))(0)
         Create(New Contact With {.LastName = tag})
         Dim both = {"Account", "Contact"}
@@ -104,7 +105,7 @@ Public Class SforceServiceTests
     End Sub
 
     <Fact>
-    Public Sub Job5_Replicate()
+    Public Sub Replicate()
         Dim start = Date.UtcNow.AddSeconds(-1)
         Dim ids = Create(Accounts(tag, 3))
         a.delete(ids.Skip(1).ToArray())
@@ -116,7 +117,7 @@ Public Class SforceServiceTests
     End Sub
 
     <Fact>
-    Public Sub Job6_WorkOnRecords()
+    Public Sub WorkOnRecords()
         Dim leads = Create({1, 2}.Select(Function(i) New Lead With {.LastName = "L" & i, .Company = tag & i}).ToArray())
         Dim converted = a.convertLead({New LeadConvert With {.leadId = leads(0)}, New LeadConvert With {.leadId = leads(1), .doNotCreateOpportunity = True}})
         Assert.Equal(leads, converted.Select(Function(r) r.leadId))
@@ -134,7 +135,7 @@ Public Class SforceServiceTests
     End Sub
 
     <Fact>
-    Public Sub Job7_Email()
+    Public Sub Email()
         Dim sent = a.sendEmail({
             New SingleEmailMessage With {.toAddresses = {"a@example.com"}, .subject = tag, .plainTextBody = "1"},
             New SingleEmailMessage With {.ccAddresses = {"b@example.com", "c@example.com"}, .subject = tag, .plainTextBody = "2"},
@@ -147,7 +148,7 @@ Public Class SforceServiceTests
     End Sub
 
     <Fact>
-    Public Sub Job8_AccountAndClock()
+    Public Sub AccountAndClock()
         Dim before = Date.UtcNow.AddSeconds(-1)
         Assert.InRange(a.getServerTimestamp().timestamp.ToUniversalTime(), before, Date.UtcNow.AddSeconds(1))
         Dim userId = a.getUserInfo().userId
@@ -164,7 +165,7 @@ Public Class SforceServiceTests
     End Sub
 
     <Fact>
-    Public Sub Job9_QuickActions()
+    Public Sub QuickActions()
         Dim accountId = Create(Accounts(tag, 1))(0)
         Create(New Contact With {.LastName = tag})
         Dim described = a.describeQuickActions({"NewAccount", "Account.NewContact"})
@@ -180,7 +181,7 @@ Public Class SforceServiceTests
     End Sub
 
     <Fact>
-    Public Sub Job10_Faults()
+    Public Sub Faults()
         AssertFault("INVALID_LOGIN", Sub() Call New SFDCService.SforceService With {.Url = fx.Endpoint}.login(fx.Username, fx.Password & "x"))
         AssertFault("MALFORMED_QUERY", Sub() a.query("SELECT FROM Account"))
         AssertFault("INVALID_TYPE", Sub() a.describeSObject("No" & tag))
@@ -209,10 +210,10 @@ Public Class SforceServiceTests
         Assert.Equal("INVALID_TYPE", a.create({New sObject()})(0).errors(0).statusCode.ToString())
     End Sub
 
-    ''' <summary>Job 11: every xxxAsync raises its own xxxCompleted with the caller's state;
+    ''' <summary>Every xxxAsync raises its own xxxCompleted with the caller's state;
     ''' Result holds the answer, or throws where the call failed.</summary>
     <Fact>
-    Public Async Function Job11_EventBasedAsync() As Threading.Tasks.Task
+    Public Async Function EventBasedAsync() As Threading.Tasks.Task
         Dim made = CType(Await Raise(a, "create", {Accounts(tag, 2)}), SFDCService.createCompletedEventArgs).Result
         Dim back = CType(Await Raise(a, "retrieve", {"Name", "Account", made.Select(Function(r) r.id).ToArray()}), SFDCService.retrieveCompletedEventArgs).Result
         Assert.Equal({tag & "-1", tag & "-2"}, Names(back))
@@ -263,9 +264,9 @@ Public Class SforceServiceTests
         End Sub
     End Class
 
-    ''' <summary>Job 12: SforceServiceCompressed sends gzip bodies and takes gzip answers.</summary>
+    ''' <summary>SforceServiceCompressed sends gzip bodies and takes gzip answers.</summary>
     <Fact>
-    Public Async Function Job12_Compression() As Threading.Tasks.Task
+    Public Async Function Compression() As Threading.Tasks.Task
         Dim z = LoginA(Of Watched)(fx)
         z.Timeout = 10000
         z.SendCompressedRequest = True

@@ -1,4 +1,4 @@
-''' <summary>Jobs 1 to 10 of PLAN.md through 001's WCF client SoapClient.</summary>
+''' <summary>SFDCServicesForce's WCF client SoapClient against the stand-in.</summary>
 <Collection("StandIn")>
 Public Class SoapClientTests
     Private ReadOnly fx As StandInFixture
@@ -22,7 +22,7 @@ Public Class SoapClientTests
     End Function
 
     <Fact>
-    Public Sub Job1_SignInAndOut()
+    Public Sub SignInAndOut()
         Dim other = NewSoapClient(fx)
         Dim logins = {1, 2}.Select(Function(i) other.login(New loginRequest With {.username = fx.Username, .password = fx.Password}).result).ToArray()
         Assert.Equal(fx.Endpoint, logins(0).serverUrl)
@@ -37,7 +37,7 @@ Public Class SoapClientTests
     End Sub
 
     <Fact>
-    Public Sub Job2_ChangeRecords()
+    Public Sub ChangeRecords()
         Dim ids = Create(Enumerable.Range(1, 3).Select(Function(i) New Account With {.Name = tag & i, .Description = "d" & i, .Website = tag & i}).ToArray())
         Dim updated = c.update(New updateRequest With {.SessionHeader = s, .sObjects = {
             New Account With {.Id = ids(0), .Name = tag & "A", .fieldsToNull = {"Description"}},
@@ -64,7 +64,7 @@ Public Class SoapClientTests
     End Sub
 
     <Fact>
-    Public Sub Job3_ReadRecords()
+    Public Sub ReadRecords()
         Dim ids = Create(Accounts(tag, 3))
         Dim soql = "SELECT Id, Name FROM Account WHERE Industry = '" & tag & "' ORDER BY Name DESC"
         Dim first = c.query(New queryRequest With {.SessionHeader = s, .QueryOptions = New QueryOptions With {.batchSize = 2, .batchSizeSpecified = True}, .queryString = soql}).result
@@ -81,7 +81,7 @@ Public Class SoapClientTests
     End Sub
 
     <Fact>
-    Public Sub Job4_Describe()
+    Public Sub Describe()
         Dim accountId = Create(Accounts(tag, 1))(0)
         Create(New Contact With {.LastName = tag})
         Dim both = {"Account", "Contact"}
@@ -111,7 +111,7 @@ Public Class SoapClientTests
     End Sub
 
     <Fact>
-    Public Sub Job5_Replicate()
+    Public Sub Replicate()
         Dim start = Date.UtcNow.AddSeconds(-1)
         Dim ids = Create(Accounts(tag, 3))
         c.delete(New deleteRequest With {.SessionHeader = s, .ids = ids.Skip(1).ToArray()})
@@ -123,7 +123,7 @@ Public Class SoapClientTests
     End Sub
 
     <Fact>
-    Public Sub Job6_WorkOnRecords()
+    Public Sub WorkOnRecords()
         Dim leads = Create({1, 2}.Select(Function(i) New Lead With {.LastName = "L" & i, .Company = tag & i}).ToArray())
         Dim converted = c.convertLead(New convertLeadRequest With {.SessionHeader = s, .leadConverts = {
             New LeadConvert With {.leadId = leads(0)},
@@ -143,7 +143,7 @@ Public Class SoapClientTests
     End Sub
 
     <Fact>
-    Public Sub Job7_Email()
+    Public Sub Email()
         Dim sent = c.sendEmail(New sendEmailRequest With {.SessionHeader = s, .messages = {
             New SingleEmailMessage With {.toAddresses = {"a@example.com"}, .subject = tag, .plainTextBody = "1"},
             New SingleEmailMessage With {.ccAddresses = {"b@example.com", "c@example.com"}, .subject = tag, .plainTextBody = "2"},
@@ -156,7 +156,7 @@ Public Class SoapClientTests
     End Sub
 
     <Fact>
-    Public Sub Job8_AccountAndClock()
+    Public Sub AccountAndClock()
         Dim before = Date.UtcNow.AddSeconds(-1)
         Dim stamp = c.getServerTimestamp(New getServerTimestampRequest With {.SessionHeader = s}).result.timestamp.ToUniversalTime()
         Assert.InRange(stamp, before, Date.UtcNow.AddSeconds(1))
@@ -173,7 +173,7 @@ Public Class SoapClientTests
     End Sub
 
     <Fact>
-    Public Sub Job9_QuickActions()
+    Public Sub QuickActions()
         Dim accountId = Create(Accounts(tag, 1))(0)
         Create(New Contact With {.LastName = tag})
         Dim described = c.describeQuickActions(New describeQuickActionsRequest With {.SessionHeader = s, .quickActions = {"NewAccount", "Account.NewContact"}}).result
@@ -190,7 +190,7 @@ Public Class SoapClientTests
     End Sub
 
     <Fact>
-    Public Sub Job10_Faults()
+    Public Sub Faults()
         AssertFault("INVALID_LOGIN", Sub() NewSoapClient(fx).login(New loginRequest With {.username = fx.Username, .password = fx.Password & "x"}))
         AssertFault("MALFORMED_QUERY", Sub() c.query(New queryRequest With {.SessionHeader = s, .queryString = "SELECT FROM Account"}))
         AssertFault("INVALID_TYPE", Sub() c.describeSObject(New describeSObjectRequest With {.SessionHeader = s, .sObjectType = "No" & tag}))
