@@ -133,14 +133,14 @@ Partial Public Class StandInServer
     Private Function DescribeDataCategoryGroupStructures(op As XElement) As Object
         Dim results As New List(Of XElement)()
         For Each pair In Children(op, "pairs")
-            Dim t = KnownType(Arg(pair, "sobject"))
-            Dim group = If(Arg(pair, "dataCategoryGroupName"), t)
+            Dim type = KnownType(Arg(pair, "sobject"))
+            Dim group = If(Arg(pair, "dataCategoryGroupName"), type)
             results.Add(Obj("result",
-                            Obj("description", "Fields of " & t),
+                            Obj("description", "Fields of " & type),
                             Obj("label", Label(group)),
                             Obj("name", group),
-                            Obj("sobject", t),
-                            Editable(t).Select(Function(f) Obj("topCategories", Obj("label", Label(f)), Obj("name", f)))))
+                            Obj("sobject", type),
+                            Editable(type).Select(Function(f) Obj("topCategories", Obj("label", Label(f)), Obj("name", f)))))
         Next
         Return results
     End Function
@@ -174,12 +174,12 @@ Partial Public Class StandInServer
     End Function
 
     Private Function DescribeLayout(op As XElement) As XElement
-        Dim t = KnownType(Arg(op, "sObjectType"))
-        Dim layoutId = DerivedId("Layout", t)
+        Dim type = KnownType(Arg(op, "sObjectType"))
+        Dim layoutId = DerivedId("Layout", type)
         Return Obj("result",
                    Obj("layouts",
-                       LayoutSection("detailLayoutSections", Label(t) & " Detail", FieldNames(t), False),
-                       LayoutSection("editLayoutSections", Label(t) & " Edit", Editable(t), True),
+                       LayoutSection("detailLayoutSections", Label(type) & " Detail", FieldNames(type), False),
+                       LayoutSection("editLayoutSections", Label(type) & " Edit", Editable(type), True),
                        Obj("id", layoutId)),
                    Args(op, "recordTypeIds").Select(Function(id, i) Obj("recordTypeMappings",
                        Obj("available", True),
@@ -218,14 +218,14 @@ Partial Public Class StandInServer
     End Function
 
     Private Function DescribeCompactLayouts(op As XElement) As XElement
-        Dim t = KnownType(Arg(op, "sObjectType"))
-        Dim layoutId = DerivedId("CompactLayout", t)
-        Dim name = t & "Compact"
+        Dim type = KnownType(Arg(op, "sObjectType"))
+        Dim layoutId = DerivedId("CompactLayout", type)
+        Dim name = type & "Compact"
         Return Obj("result",
                    Obj("compactLayouts",
-                       Editable(t).Select(Function(f, i) LayoutItem("fieldItems", f, False, i + 1)),
+                       Editable(type).Select(Function(f, i) LayoutItem("fieldItems", f, False, i + 1)),
                        Obj("id", layoutId),
-                       Obj("label", Label(t) & " Compact Layout"),
+                       Obj("label", Label(type) & " Compact Layout"),
                        Obj("name", name)),
                    Obj("defaultCompactLayoutId", layoutId),
                    Args(op, "recordTypeIds").Select(Function(id) Obj("recordTypeCompactLayoutMappings",
@@ -237,10 +237,10 @@ Partial Public Class StandInServer
     End Function
 
     Private Function DescribeApprovalLayout(op As XElement) As Object
-        Dim t = KnownType(Arg(op, "sObjectType"))
+        Dim type = KnownType(Arg(op, "sObjectType"))
         Return Obj("result", Args(op, "approvalProcessNames").Select(Function(name) Obj("approvalLayouts",
                    Obj("label", Label(name)),
-                   Editable(t).Select(Function(f, i) LayoutItem("layoutItems", f, False, i + 1)),
+                   Editable(type).Select(Function(f, i) LayoutItem("layoutItems", f, False, i + 1)),
                    Obj("name", name))))
     End Function
 
@@ -259,25 +259,25 @@ Partial Public Class StandInServer
 
     Private Function QuickActionTarget(name As String) As String
         If name Is Nothing Then Return Nothing
-        Dim n = name.Substring(name.LastIndexOf("."c) + 1)
-        Dim t As String = Nothing
-        If n.StartsWith("New") AndAlso types.TryGetValue(n.Substring(3), t) Then Return t
-        If types.TryGetValue(n, t) Then Return t
+        Dim baseName = name.Substring(name.LastIndexOf("."c) + 1)
+        Dim type As String = Nothing
+        If baseName.StartsWith("New") AndAlso types.TryGetValue(baseName.Substring(3), type) Then Return type
+        If types.TryGetValue(baseName, type) Then Return type
         Return Nothing
     End Function
 
     Private Function DescribeQuickActions(op As XElement) As Object
         Dim results As New List(Of XElement)()
         For Each name In Args(op, "quickActions")
-            Dim t = QuickActionTarget(name)
-            If t Is Nothing Then Throw New SoapFault("INVALID_TYPE", "No quick action named " & name & " (use NewType for a type it holds)")
+            Dim type = QuickActionTarget(name)
+            If type Is Nothing Then Throw New SoapFault("INVALID_TYPE", "No quick action named " & name & " (use NewType for a type it holds)")
             Dim context = If(name.Contains("."), name.Substring(0, name.LastIndexOf("."c)), Nothing)
             results.Add(Obj("result",
                             If(context Is Nothing, Nothing, Obj("contextSobjectType", context)),
-                            Obj("label", "New " & Label(t)),
-                            LayoutSection("layout", Label(t), Editable(t), True),
+                            Obj("label", "New " & Label(type)),
+                            LayoutSection("layout", Label(type), Editable(type), True),
                             Obj("name", name),
-                            Obj("targetSobjectType", t),
+                            Obj("targetSobjectType", type),
                             Obj("type", "Create")))
         Next
         Return results
@@ -295,16 +295,15 @@ Partial Public Class StandInServer
     ''' <summary>Per action, the default values of a new record of its type: a reference to
     ''' the context record when one is given.</summary>
     Private Function RetrieveQuickActionTemplates(op As XElement) As Object
-        Dim contextId = Arg(op, "contextId")
-        Dim context = Find(contextId)
+        Dim context = Find(Arg(op, "contextId"))
         Dim results As New List(Of XElement)()
         For Each name In Args(op, "quickActionNames")
-            Dim t = QuickActionTarget(name)
-            If t Is Nothing Then
+            Dim type = QuickActionTarget(name)
+            If type Is Nothing Then
                 results.Add(Obj("result", Obj("success", False), ErrorXml("errors", "INVALID_TYPE", "No quick action named " & name)))
                 Continue For
             End If
-            Dim values = New XElement(EntNs + "defaultValues", New XAttribute(XsiNs + "type", "sf:" & t))
+            Dim values = New XElement(EntNs + "defaultValues", New XAttribute(XsiNs + "type", "sf:" & type))
             If context IsNot Nothing AndAlso Not context.Deleted Then values.Add(New XElement(ObjNs + (context.Type & "Id"), context.Id))
             results.Add(Obj("result", values, Obj("success", True)))
         Next

@@ -164,15 +164,15 @@ Partial Public Class StandInServer
             Dim rest = m.Groups("returning").Value
             Dim position = 0
             Do While position < rest.Length
-                Dim r = ReturningPattern.Match(rest, position)
-                If Not r.Success OrElse r.Length = 0 Then Throw New SoapFault("MALFORMED_SEARCH", "unexpected RETURNING clause '" & rest & "'")
+                Dim clause = ReturningPattern.Match(rest, position)
+                If Not clause.Success OrElse clause.Length = 0 Then Throw New SoapFault("MALFORMED_SEARCH", "unexpected RETURNING clause '" & rest & "'")
                 Dim fields As New List(Of String)()
-                If r.Groups("fields").Success AndAlso r.Groups("fields").Value.Trim() <> "" Then
-                    fields = FieldList(r.Groups("fields").Value)
-                    If fields Is Nothing Then Throw New SoapFault("MALFORMED_SEARCH", "unexpected field list '" & r.Groups("fields").Value & "'")
+                If clause.Groups("fields").Success AndAlso clause.Groups("fields").Value.Trim() <> "" Then
+                    fields = FieldList(clause.Groups("fields").Value)
+                    If fields Is Nothing Then Throw New SoapFault("MALFORMED_SEARCH", "unexpected field list '" & clause.Groups("fields").Value & "'")
                 End If
-                wanted(r.Groups("type").Value) = fields
-                position = r.Index + r.Length
+                wanted(clause.Groups("type").Value) = fields
+                position = clause.Index + clause.Length
             Loop
         End If
         Dim found = records.Where(Function(rec) Not rec.Deleted AndAlso (wanted.Count = 0 OrElse wanted.ContainsKey(rec.Type)) AndAlso

@@ -67,7 +67,7 @@ Partial Public Class StandInServer
         Dim prefix As String = Nothing
         If Not prefixes.TryGetValue(type, prefix) Then
             Dim n = prefixes.Count
-            prefix = "a" & IdDigits(n \ 36 Mod 36) & IdDigits(n Mod 36)
+            prefix = "a" & IdDigits(n \ IdDigits.Length Mod IdDigits.Length) & IdDigits(n Mod IdDigits.Length)
             prefixes(type) = prefix
         End If
         Return prefix
