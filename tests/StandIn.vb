@@ -35,7 +35,7 @@ Public Module Helpers
     End Function
 
     ''' <summary>A SoapClient signed in as the stand-in's user, and its session header.</summary>
-    Public Function LoginW(fx As StandInFixture, ByRef session As SessionHeader) As SoapClient
+    Public Function LoginSoapClient(fx As StandInFixture, ByRef session As SessionHeader) As SoapClient
         Dim client = NewSoapClient(fx)
         Dim result = client.login(New loginRequest With {.username = fx.Username, .password = fx.Password}).result
         session = New SessionHeader With {.sessionId = result.sessionId}
@@ -43,7 +43,7 @@ Public Module Helpers
     End Function
 
     ''' <summary>An SforceService (or subclass) signed in as the stand-in's user.</summary>
-    Public Function LoginA(Of T As {SFDCService.SforceService, New})(fx As StandInFixture) As T
+    Public Function LoginSforceService(Of T As {SFDCService.SforceService, New})(fx As StandInFixture) As T
         Dim client As New T With {.Url = fx.Endpoint}
         Dim result = client.login(fx.Username, fx.Password)
         client.Url = result.serverUrl
@@ -51,8 +51,8 @@ Public Module Helpers
         Return client
     End Function
 
-    Public Function LoginA(fx As StandInFixture) As SFDCService.SforceService
-        Return LoginA(Of SFDCService.SforceService)(fx)
+    Public Function LoginSforceService(fx As StandInFixture) As SFDCService.SforceService
+        Return LoginSforceService(Of SFDCService.SforceService)(fx)
     End Function
 
     ''' <summary>Accounts named tag-1, tag-2, ... with the tag as Industry.</summary>
